@@ -101,6 +101,7 @@ Partial Public Class Form1
     Friend WithEvents TextBox110 As System.Windows.Forms.TextBox
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
 
     Private Sub TextBox84_TextChanged(sender As Object, e As EventArgs) Handles TextBox84.TextChanged
         ' Val reads only the leading number and returns 0 for empty or non-numeric text, so these
