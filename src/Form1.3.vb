@@ -297,9 +297,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        ' Array bounds are inclusive, so this is one row of 124 cells, matching Resize(1, 124)
-        ' below. Indexes 0 to 123 map to columns A to DT.
-        Dim Values(0, 123) As Object
+        ' Array bounds are inclusive, so this is one row of 123 cells, matching Resize(1, 123)
+        ' below. Indexes 0 to 122 map to columns A to DS.
+        Dim Values(0, 122) As Object
         Values(0, 0) = TextBox1.Text
         ' DateTimePicker values go in as DateTime, so Excel receives dates rather than text.
         Values(0, 1) = DateTimePicker1.Value
@@ -409,39 +409,43 @@ Partial Public Class Form1
         Values(0, 105) = TextBox77.Text
         Values(0, 106) = TextBox78.Text
         Values(0, 107) = TextBox79.Text
-        Values(0, 109) = TextBox80.Text
-        Values(0, 110) = TextBox81.Text
-        Values(0, 111) = TextBox82.Text
-        Values(0, 112) = TextBox83.Text
-        Values(0, 113) = TextBox84.Text
-        Values(0, 114) = TextBox85.Text
-        Values(0, 115) = TextBox86.Text
-        Values(0, 116) = TextBox87.Text
-        Values(0, 117) = TextBox88.Text
-        Values(0, 118) = TextBox89.Text
-        Values(0, 119) = TextBox90.Text
-        Values(0, 120) = TextBox91.Text
-        Values(0, 121) = TextBox92.Text
-        Values(0, 122) = TextBox93.Text
-        Values(0, 123) = TextBox15.Text
+        Values(0, 108) = TextBox80.Text
+        Values(0, 109) = TextBox81.Text
+        Values(0, 110) = TextBox82.Text
+        Values(0, 111) = TextBox83.Text
+        Values(0, 112) = TextBox84.Text
+        Values(0, 113) = TextBox85.Text
+        Values(0, 114) = TextBox86.Text
+        Values(0, 115) = TextBox87.Text
+        Values(0, 116) = TextBox88.Text
+        Values(0, 117) = TextBox89.Text
+        Values(0, 118) = TextBox90.Text
+        Values(0, 119) = TextBox91.Text
+        Values(0, 120) = TextBox92.Text
+        Values(0, 121) = TextBox93.Text
+        Values(0, 122) = TextBox15.Text
 
         'Создание объекта, который будет хранить в себе объкт таблицы Exsel
         Dim oEs As Object = CreateObject("Excel.Application")
-        'Open_metod открывает файл который в нем есть
-        oEs.Workbooks.Open("C:\Воинский учет Рыбинск\baza.xls")
-        ' A new automation instance starts with no open workbooks, so Workbooks(1) is the file
-        ' just opened. ActiveSheet is whichever sheet was active when that file was last saved.
-        Dim oSheet As Object = oEs.Workbooks(1).ActiveSheet
-        'Visible = false программно открываем Excel но его не видно а мы в нем работаем
-        oEs.Visible = False
-        ' The row always goes to A1 of that sheet, so each save replaces the previous entry rather
-        ' than adding a new row. A two-dimensional array is needed for Range.Value to fill the
-        ' cells across one row.
-        oSheet.Range("A1").Resize(1, 124).Value = Values
-        oEs.Workbooks(1).save
-        ' Close(True) saves again before closing, and Quit ends the Excel instance started above.
-        oEs.Workbooks(1).Close(True)
-        oEs.Quit
+        Try
+            'Open_metod открывает файл который в нем есть
+            oEs.Workbooks.Open("C:\Воинский учет Рыбинск\baza.xls")
+            ' A new automation instance starts with no open workbooks, so Workbooks(1) is the file
+            ' just opened. ActiveSheet is whichever sheet was active when that file was last saved.
+            Dim oSheet As Object = oEs.Workbooks(1).ActiveSheet
+            'Visible = false программно открываем Excel но его не видно а мы в нем работаем
+            oEs.Visible = False
+            ' The row always goes to A1 of that sheet, so each save replaces the previous entry rather
+            ' than adding a new row. A two-dimensional array is needed for Range.Value to fill the
+            ' cells across one row.
+            oSheet.Range("A1").Resize(1, 123).Value = Values
+            oEs.Workbooks(1).save
+            ' Close(True) saves again before closing. Quit, in Finally, ends the Excel instance started
+            ' above even when a step before it fails.
+            oEs.Workbooks(1).Close(True)
+        Finally
+            oEs.Quit
+        End Try
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged

@@ -135,7 +135,7 @@ Public Class Form1Tests
             Assert.Equal("ООО Ромашка", Row.GetCell(2).StringCellValue)
             Assert.Equal("7", Row.GetCell(50).StringCellValue)
             Assert.Equal("2", Row.GetCell(98).StringCellValue)
-            Assert.Equal("7", Row.GetCell(123).StringCellValue)
+            Assert.Equal("7", Row.GetCell(122).StringCellValue)
         End Using
     End Sub
 
