@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits Form
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles рег.Click
+    Private Sub рег_Click(sender As Object, e As EventArgs) Handles рег.Click
 
     End Sub
 

@@ -265,7 +265,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBox110_TextChanged(sender As Object, e As EventArgs) Handles TextBox106.TextChanged
+    Private Sub TextBox106_TextChanged(sender As Object, e As EventArgs) Handles TextBox106.TextChanged
         ' Any edit to TextBox106 is replaced with the sum of TextBox44, TextBox50, TextBox59 and
         ' TextBox65. The assignment raises TextChanged once more, and that pass writes the same
         ' text, which raises no further event.
