@@ -25,7 +25,7 @@ Partial Public Class Form1
         ' TextBox40 has to be filled first, because while it is blank it reads as 0 and any
         ' positive reserve count fails here. For example, TextBox42 = 5 and TextBox43 = 3 give
         ' TextBox41 = 8; with TextBox40 = 6 the warning shows and both parts are cleared.
-        If Val(TextBox41.Text) > Val(textbox40.text) Then
+        If Val(TextBox41.Text) > Val(TextBox40.Text) Then
             MsgBox("Значение 'всего граждан, пребываюших в запасе,' не может быть больше значения 'всего работающих'")
             ' TextBox41 itself is not cleared. Clearing its two parts re-fires their handlers,
             ' which rewrite it as their sum, so it ends as "0" rather than blank.
@@ -40,7 +40,7 @@ Partial Public Class Form1
     Private Sub TextBox47_TextChanged(sender As Object, e As EventArgs) Handles TextBox47.TextChanged
         TextBox56.Text = Val(TextBox41.Text) + Val(TextBox47.Text) + Val(TextBox62.Text) + Val(TextBox68.Text)
 
-        If Val(TextBox47.Text) > Val(textbox46.text) Then
+        If Val(TextBox47.Text) > Val(TextBox46.Text) Then
             MsgBox("Значение 'всего граждан, пребываюших в запасе,' не может быть больше значения 'всего работающих'")
             TextBox48.Clear()
             TextBox49.Clear()
@@ -149,8 +149,8 @@ Partial Public Class Form1
 
         If Val(TextBox50.Text) > Val(TextBox47.Text) Then
             MsgBox("Значение 'имеют моб предписание' не может быть больше значения 'всего граждан, пребывающих в запасе'")
-                TextBox50.Clear()
-            End If
+            TextBox50.Clear()
+        End If
     End Sub
 
     Private Sub TextBox59_TextChanged(sender As Object, e As EventArgs) Handles TextBox59.TextChanged
